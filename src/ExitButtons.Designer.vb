@@ -36,12 +36,12 @@ Partial Class ExitButtons
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
-        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
         Me.Text = "Exit Buttons -- Clcik to Stop"
         Me.ClientSize = New System.Drawing.Size(400, 292)
         Me.Location = New System.Drawing.Point(4, 20)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         Me.ControlBox = True
@@ -57,7 +57,7 @@ Partial Class ExitButtons
         Me.Name = "ExitButtons"
         Me.Command4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command4.Text = "Exit"
-        Me.Command4.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command4.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command4.Size = New System.Drawing.Size(100, 34)
         Me.Command4.Location = New System.Drawing.Point(22, 214)
         Me.Command4.TabIndex = 8
@@ -71,7 +71,7 @@ Partial Class ExitButtons
         Me.Command4.Name = "Command4"
         Me.Command5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command5.Text = "Quit"
-        Me.Command5.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command5.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command5.Size = New System.Drawing.Size(100, 34)
         Me.Command5.Location = New System.Drawing.Point(22, 86)
         Me.Command5.TabIndex = 7
@@ -85,7 +85,7 @@ Partial Class ExitButtons
         Me.Command5.Name = "Command5"
         Me.Command6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command6.Text = "Stop"
-        Me.Command6.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command6.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command6.Size = New System.Drawing.Size(100, 34)
         Me.Command6.Location = New System.Drawing.Point(22, 150)
         Me.Command6.TabIndex = 6
@@ -99,7 +99,7 @@ Partial Class ExitButtons
         Me.Command6.Name = "Command6"
         Me.Command10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command10.Text = "Basta"
-        Me.Command10.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command10.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command10.Size = New System.Drawing.Size(100, 34)
         Me.Command10.Location = New System.Drawing.Point(148, 214)
         Me.Command10.TabIndex = 5
@@ -113,7 +113,7 @@ Partial Class ExitButtons
         Me.Command10.Name = "Command10"
         Me.Command2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command2.Text = "Arresto"
-        Me.Command2.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command2.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command2.Size = New System.Drawing.Size(100, 34)
         Me.Command2.Location = New System.Drawing.Point(278, 214)
         Me.Command2.TabIndex = 4
@@ -127,7 +127,7 @@ Partial Class ExitButtons
         Me.Command2.Name = "Command2"
         Me.Command3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command3.Text = "Anschlag"
-        Me.Command3.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command3.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command3.Size = New System.Drawing.Size(100, 34)
         Me.Command3.Location = New System.Drawing.Point(278, 150)
         Me.Command3.TabIndex = 3
@@ -141,7 +141,7 @@ Partial Class ExitButtons
         Me.Command3.Name = "Command3"
         Me.Command7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command7.Text = "Pare"
-        Me.Command7.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command7.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command7.Size = New System.Drawing.Size(100, 34)
         Me.Command7.Location = New System.Drawing.Point(148, 86)
         Me.Command7.TabIndex = 2
@@ -155,7 +155,7 @@ Partial Class ExitButtons
         Me.Command7.Name = "Command7"
         Me.Command8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command8.Text = "Alto"
-        Me.Command8.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command8.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command8.Size = New System.Drawing.Size(100, 34)
         Me.Command8.Location = New System.Drawing.Point(150, 150)
         Me.Command8.TabIndex = 1
@@ -169,7 +169,7 @@ Partial Class ExitButtons
         Me.Command8.Name = "Command8"
         Me.Command9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Command9.Text = "Batente"
-        Me.Command9.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command9.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         Me.Command9.Size = New System.Drawing.Size(100, 34)
         Me.Command9.Location = New System.Drawing.Point(278, 86)
         Me.Command9.TabIndex = 0
@@ -182,7 +182,7 @@ Partial Class ExitButtons
         Me.Command9.TabStop = True
         Me.Command9.Name = "Command9"
         Me.Label3.Text = "Others"
-        Me.Label3.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 0)
         Me.Label3.Size = New System.Drawing.Size(100, 33)
         Me.Label3.Location = New System.Drawing.Point(278, 30)
         Me.Label3.TabIndex = 11
@@ -198,7 +198,7 @@ Partial Class ExitButtons
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label3.Name = "Label3"
         Me.Label2.Text = "Spanish"
-        Me.Label2.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 0)
         Me.Label2.Size = New System.Drawing.Size(100, 33)
         Me.Label2.Location = New System.Drawing.Point(150, 30)
         Me.Label2.TabIndex = 10
@@ -214,7 +214,7 @@ Partial Class ExitButtons
         Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label2.Name = "Label2"
         Me.Label1.Text = "English"
-        Me.Label1.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 0)
         Me.Label1.Size = New System.Drawing.Size(100, 33)
         Me.Label1.Location = New System.Drawing.Point(22, 30)
         Me.Label1.TabIndex = 9
