@@ -56,55 +56,55 @@ Friend Class ExitButtons
 	End Sub
 	
 	
-	Private Sub Command10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command10.Click
+	Private Sub BastaButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BastaButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+	Private Sub ArrestoButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ArrestoButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
+	Private Sub AnschlagButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AnschlagButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
+	Private Sub ExitButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ExitButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
+	Private Sub QuitButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles QuitButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
+	Private Sub StopButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles StopButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
+	Private Sub PareButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PareButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
+	Private Sub AltoButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AltoButton.Click
 		
 		Me.Close()
 		
 	End Sub
 	
-	Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
+	Private Sub BatenteButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BatenteButton.Click
 		
 		Me.Close()
 		

@@ -9,7 +9,7 @@ Public Class ExitButtonsTests
 		Dim clickOnce As EventHandler = Sub(sender, e)
 			RemoveHandler Application.Idle, clickOnce
 			shown = ExitButtons.DefInstance
-			shown.Command4.PerformClick()
+			shown.ExitButton.PerformClick()
 		End Sub
 		Dim ui As New Threading.Thread(Sub()
 			AddHandler Application.Idle, clickOnce
@@ -26,7 +26,7 @@ Public Class ExitButtonsTests
 
 	<Fact>
 	Public Sub EachOfTheNineButtonsClosesItsForm()
-		For Each name In {"Command2", "Command3", "Command4", "Command5", "Command6", "Command7", "Command8", "Command9", "Command10"}
+		For Each name In {"ArrestoButton", "AnschlagButton", "ExitButton", "QuitButton", "StopButton", "PareButton", "AltoButton", "BatenteButton", "BastaButton"}
 			Dim form As New ExitButtons
 			form.Show()
 			DirectCast(form.Controls(name), Button).PerformClick()
